@@ -1886,11 +1886,11 @@ Public Class Form1
             ' int3 is how many whole decorated copies fit in one window. It is 1 when the copy is
             ' shorter than disk (for example Int(30 / 25)) and 0 when the copy is longer.
             int3 = Int(disk / lennam(acstat)) 'poce celych opakuvani retazca v label
-            ' For the 25-character example this gives 1*25 + 25 - 30 + 4 = 24. The window at 24
-            ' holds the same characters as the window at 99 that was just shown, because the
-            ' copies repeat every 25 characters and each copy starts with " -- ". The scroll
-            ' therefore carries on without a visible jump.
-            posun = int3 * lennam(acstat) + lennam(acstat) - disk + 4 ' 4 su pozicie do ktorych sa vzdy vsunie koniec a potom zasec prikaz na pustenie prvej posun =1
+            ' For the 25-character example this gives 1*25 + 25 - 30 + 4 + 1 = 25. The window at
+            ' 25 holds the characters the window at 100 would, one on from the window at 99 that
+            ' was just shown, because the copies repeat every 25 characters and each copy starts
+            ' with " -- ". The scroll therefore carries on without a visible jump.
+            posun = int3 * lennam(acstat) + lennam(acstat) - disk + 4 + 1 ' 4 su pozicie do ktorych sa vzdy vsunie koniec a potom zasec prikaz na pustenie prvej posun =1
         End If
         ' DayOfWeek covers all seven days, so Case Else only sets an empty prefix.
         dayNumber = DateTime.Today.DayOfWeek

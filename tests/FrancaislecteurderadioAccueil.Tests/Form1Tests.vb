@@ -154,15 +154,17 @@ Public Class Form1Tests
     Public Sub TimerShowsClockDateAndScrollsTheNameOneCharacterATick()
         Dim copy = " -- (1) Live9 - La France"
         Dim padded = String.Concat(Enumerable.Repeat(copy, 5)) & " -- "
-        ' The wrap after the window at 99 lands on 24, the same characters, and goes on from 25.
+        ' After the window at 99 the wrap goes on from 25, the characters the window at 100 would
+        ' hold, so no tick shows the same window twice.
         Dim expected = Enumerable.Range(1, 99).Concat(Enumerable.Range(25, 3)).Select(Function(p) padded.Substring(p - 1, 30)).ToList()
         Using form = StartIn(Settings("1", "50"))
             Dim label1 = form.Controls("Label1")
-            Dim seen As New List(Of String) From {label1.Text}
+            Dim seen As New List(Of String)
+            Dim timer1 = CType(GetType(Form1).GetProperty("Timer1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), System.Windows.Forms.Timer)
+            AddHandler timer1.Tick, Sub() seen.Add(label1.Text)
             Dim clock = Stopwatch.StartNew()
             While seen.Count < expected.Count AndAlso clock.ElapsedMilliseconds < 60000
                 Application.DoEvents()
-                If label1.Text <> seen.Last() Then seen.Add(label1.Text)
                 Thread.Sleep(5)
             End While
             Assert.Equal(expected, seen)

@@ -1882,15 +1882,15 @@ Public Class Form1
         ' padded name. With a 25-character name the padded string is 129 long, so this fires when
         ' posun reaches 100.
         If posun + disk > Len(namstat(acstat)) Then
-            Dim int3 As Integer
-            ' int3 is how many whole decorated copies fit in one window. It is 1 when the copy is
-            ' shorter than disk (for example Int(30 / 25)) and 0 when the copy is longer.
-            int3 = Int(disk / lennam(acstat)) 'poce celych opakuvani retazca v label
+            Dim wholeCopies As Integer
+            ' wholeCopies is how many whole decorated copies fit in one window. It is 1 when the copy
+            ' is shorter than disk (for example Int(30 / 25)) and 0 when the copy is longer.
+            wholeCopies = Int(disk / lennam(acstat)) 'poce celych opakuvani retazca v label
             ' For the 25-character example this gives 1*25 + 25 - 30 + 4 + 1 = 25. The window at
             ' 25 holds the characters the window at 100 would, one on from the window at 99 that
             ' was just shown, because the copies repeat every 25 characters and each copy starts
             ' with " -- ". The scroll therefore carries on without a visible jump.
-            posun = int3 * lennam(acstat) + lennam(acstat) - disk + 4 + 1 ' 4 su pozicie do ktorych sa vzdy vsunie koniec a potom zasec prikaz na pustenie prvej posun =1
+            posun = wholeCopies * lennam(acstat) + lennam(acstat) - disk + 4 + 1 ' 4 su pozicie do ktorych sa vzdy vsunie koniec a potom zasec prikaz na pustenie prvej posun =1
         End If
         ' DayOfWeek covers all seven days, so Case Else only sets an empty prefix.
         dayNumber = DateTime.Today.DayOfWeek
